@@ -109,7 +109,7 @@ Public Class Form1
         ' Anything other than Yes leaves the profile as it is.
         Select Case MsgBox("You are about to remove a server profile. All associated information will be lost." & vbNewLine & vbNewLine & "Do you want to continue?", MsgBoxStyle.YesNo, "Delete Server Profile")
             Case MsgBoxResult.Yes
-                deleteProfile()
+                mdlProfiles.deleteProfile()
             Case Else
                 ' Do nothing.
         End Select
