@@ -18,6 +18,8 @@ Module mdlProfiles
     Public Sub createProfilesFile()
         ' -1 means no profile is selected.
         My.Settings.lastProfile = -1
+        ' An empty list, so Profiles.Length can be read before the first profile is saved.
+        ReDim Profiles(-1)
         File.Create(profilesFile).Close()
     End Sub
     Public Sub loadProfiles()
