@@ -42,7 +42,7 @@ Public Class frmNewIRCProfile
         txtNick.Select()
     End Sub
 
-    Public Sub enableSaveButton() Handles txtPort.TextChanged, txtBotName.TextChanged, txtNick.TextChanged, txtIP.TextChanged, txtPort.TextChanged
+    Public Sub enableSaveButton() Handles txtPort.TextChanged, txtBotName.TextChanged, txtNick.TextChanged, txtIP.TextChanged, txtPass.TextChanged
         ' Save is enabled only while all five fields hold text.
         If String.IsNullOrEmpty(txtNick.Text) = True Or String.IsNullOrEmpty(txtPass.Text) = True Or String.IsNullOrEmpty(txtIP.Text) = True Or String.IsNullOrEmpty(txtPort.Text) = True Or String.IsNullOrEmpty(txtBotName.Text) = True Then
             btnSave.Enabled = False
