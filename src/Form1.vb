@@ -421,6 +421,7 @@ Public Class Form1
         ' File.Delete does not throw when the file is already gone, so a repeated purge still
         ' clears the lists.
         IO.File.Delete(gamesFile)
+        ReDim games(-1)
 
         clearCB(cbGames)
         ' The profile editor keeps its own copy of the games list, so both are cleared.
@@ -445,6 +446,7 @@ Public Class Form1
     Private Sub miPurgeProfiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miPurgeProfiles.Click
 
         IO.File.Delete(profilesFile)
+        ReDim profiles(-1)
         clearCB(cbProfile)
 
     End Sub
