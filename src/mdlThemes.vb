@@ -26,8 +26,9 @@ Module mdlThemes
 
         Dim line As String
 
-        ' Emptied first so a reload does not append to the old array.
+        ' Emptied first so a reload does not append to the old array and list.
         Array.Resize(Themes, 0)
+        Form1.cbTheme.Items.Clear()
 
         Dim reader As New StringReader(My.Resources.Themes)
 
@@ -63,6 +64,8 @@ Module mdlThemes
         For t = 0 To i
             Form1.cbTheme.Items.Add(Themes(t).themeName)
         Next
+        ' Selecting the saved theme applies it through changeTheme.
+        Form1.cbTheme.SelectedIndex = My.Settings.lastTheme
 
     End Sub
 
