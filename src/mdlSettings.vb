@@ -30,7 +30,7 @@ Module mdlSettings
         Form1.miClose2.Checked = My.Settings.closeOnConnect2
 
         Form1.miSaveLast.Checked = My.Settings.saveSettings
-        Form1.miTestMenu.Checked = My.Settings.testMenu
+        Form1.miHideTestMenu.Checked = Not My.Settings.testMenu
         Form1.miTestMode.Checked = My.Settings.testMode
         Form1.miDebugMode.Checked = My.Settings.debugMode
 
@@ -88,7 +88,8 @@ Module mdlSettings
         My.Settings.lastTheme = 0
         My.Settings.lastIRC = 0
         Form1.cbIRCProfiles.SelectedIndex = 0
-        Form1.cbTheme.SelectedIndex = 0
+        ' The theme list is filled only in test mode.
+        If Form1.cbTheme.Items.Count > 0 Then Form1.cbTheme.SelectedIndex = 0
 
         clearFields()
 
