@@ -30,6 +30,20 @@ Public Class GameTests
         Check(Lines(gamesFile).Contains("GAMETITLE=Game A2|PATH=/g/a2"), "games.ein holds the edit")
     End Sub
 
+    ' Job 2: Locate puts the chosen file into the path field.
+    Public Sub LocatePutsChosenFileIntoPath()
+        Start()
+        Dim chosen As String = Nothing
+        Drive(Sub() Click(Forms.Form1.pbAddGame),
+              Sub(f)
+                  Forms.frmAddGame.btnLocate.PerformClick()
+                  chosen = Forms.frmAddGame.txtPath.Text
+                  f.Close()
+              End Sub,
+              PickFile("/usr/bin/env"))
+        Equal("/usr/bin/env", chosen)
+    End Sub
+
     ' Job 2 from the profile dialog: the new game shows in that dialog's list.
     Public Sub AddGameFromProfileDialog()
         Start(GameLine("Game A", "/g/a"))

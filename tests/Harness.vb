@@ -181,6 +181,24 @@ Module Harness
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, {New KeyPressEventArgs(ChrW(13))})
     End Sub
 
+    ''' <summary>
+    ''' A step that answers Mono's file dialog: the file name typed into its name box, then Open.
+    ''' </summary>
+    Public Function PickFile(file As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim all As New List(Of Control)
+                   Dim pending As New Queue(Of Control)({f})
+                   Do While pending.Count > 0
+                       For Each child As Control In pending.Dequeue().Controls
+                           all.Add(child)
+                           pending.Enqueue(child)
+                       Next
+                   Loop
+                   all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   all.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
     Public ReadOnly Yes As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
     Public ReadOnly No As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.No
 

@@ -1,0 +1,73 @@
+Public Class ResetTests
+
+    Private Shared Sub StartWithEverything()
+        Start(GameLine("Game A", "/g/a"), ProfileLine("Game A", "Main", "me", "1.2.3.4", "4848"), IRCLine("me", "pw", "irc.local", "6667", "Bot"),
+              Sub()
+                  Settings.lastNick = "me"
+                  Settings.lastGameTitle = 0
+                  Settings.lastProfile = 0
+                  Settings.lastIRC = 1
+                  Settings.closeOnConnect = True
+              End Sub)
+    End Sub
+
+    ' Job 20: Clear Saved Default Profile.
+    Public Sub ClearSavedDefaultProfile()
+        StartWithEverything()
+        Equal(0, Forms.Form1.cbProfile.SelectedIndex)
+        Forms.Form1.miClearProfile.PerformClick()
+        Equal(-1, Settings.lastProfile)
+        Equal(-1, Forms.Form1.cbProfile.SelectedIndex)
+    End Sub
+
+    ' Job 20: Reset Fields, outside test mode, clears the saved settings and the fields.
+    Public Sub ResetFieldsOutsideTestMode()
+        StartWithEverything()
+        Forms.Form1.miClearDefaultFields.PerformClick()
+        Equal("|-1|-1|0|False", String.Join("|", Settings.lastNick, Settings.lastGameTitle, Settings.lastProfile, Settings.lastIRC, Settings.closeOnConnect))
+        Equal("|-1|0", String.Join("|", Forms.Form1.txtNick.Text, Forms.Form1.cbGames.SelectedIndex, Forms.Form1.cbIRCProfiles.SelectedIndex))
+        Check(Not Forms.Form1.btnLaunchSP.Enabled, "buttons disabled")
+    End Sub
+
+    ' Job 20: the purges delete the files and the lists, and what is saved next does not bring the purged back.
+    Public Sub PurgesForgetThePurged()
+        StartWithEverything()
+        Forms.Form1.miPurgeGamesList.PerformClick()
+        Forms.Form1.miPurgeProfiles.PerformClick()
+        Forms.Form1.miPurgeIRCProfiles.PerformClick()
+        Check(Not File.Exists(gamesFile) AndAlso Not File.Exists(profilesFile) AndAlso Not File.Exists(IRCFile), "files deleted")
+        Equal("||None", Items(Forms.Form1.cbGames) & "|" & Items(Forms.Form1.cbProfile) & "|" & Items(Forms.Form1.cbIRCProfiles))
+
+        Drive(Sub() Click(Forms.Form1.pbAddGame),
+              Sub(f)
+                  Forms.frmAddGame.txtTitle.Text = "Game B"
+                  Forms.frmAddGame.txtPath.Text = "/g/b"
+                  Forms.frmAddGame.btnSave.PerformClick()
+                  If f.Visible Then f.Close()
+              End Sub)
+        Equal("Game B", Items(Forms.Form1.cbGames))
+        Check(Not Lines(gamesFile).Contains("Game A"), "games.ein holds only the new game")
+
+        Forms.Form1.txtNick.Text = "me"
+        Forms.Form1.txtIP.Text = "1.2.3.4"
+        Forms.Form1.txtPort.Text = "4848"
+        Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile),
+              Sub(f)
+                  Forms.frmNewProfile.txtServerName.Text = "New"
+                  Forms.frmNewProfile.btnSave.PerformClick()
+                  If f.Visible Then f.Close()
+              End Sub)
+        Equal("Game B - New", Items(Forms.Form1.cbProfile))
+        Check(Not Lines(profilesFile).Contains("Main"), "profiles.ein holds only the new profile")
+    End Sub
+
+    ' Job 20: Complete Reset runs every step, outside test mode too.
+    Public Sub CompleteReset()
+        StartWithEverything()
+        Forms.Form1.miCompleteReset.PerformClick()
+        Check(Not File.Exists(gamesFile) AndAlso Not File.Exists(profilesFile) AndAlso Not File.Exists(IRCFile), "files deleted")
+        Equal("|-1|", Settings.lastNick & "|" & Settings.lastProfile & "|" & Items(Forms.Form1.cbGames))
+        Equal("None", Items(Forms.Form1.cbIRCProfiles))
+    End Sub
+
+End Class
