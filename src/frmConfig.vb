@@ -779,6 +779,14 @@ Public Class frmConfig
     End Sub
 
     ''' <summary>
+    ''' OK applies the values as Apply does, then closes; Cancel closes without applying.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click, btnCancel.Click
+        If sender Is btnOK Then Button1_Click(sender, e)
+        Me.Close()
+    End Sub
+
+    ''' <summary>
     ''' Maps the slider index to the width and height strings used by Apply, and shows them in
     ''' Label1. The order must match the table in Form1_Activated. For example, index 9 gives "1360"
     ''' and "768".
