@@ -140,6 +140,15 @@ Module Harness
     End Sub
 
     ''' <summary>
+    ''' Picks an entry in a list that has the focus, as a user does.
+    ''' </summary>
+    Public Sub Pick(box As ComboBox, index As Integer)
+        box.Focus()
+        box.SelectedIndex = index
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
     ''' Runs action while a WinForms timer answers each window that it opens, newest first: each
     ''' step gets one window (a dialog or a message box) and must close it. A window with no step
     ''' left is closed. Returns the text of each window: a message box's message, a dialog's title.

@@ -33,7 +33,7 @@ Public Class ProfileTests
         Dim said = Drive(Sub() Click(Forms.Form1.pbEditServerProfile))
         Equal("You must select a profile first!", said(0))
 
-        Forms.Form1.cbProfile.SelectedIndex = 1
+        Pick(Forms.Form1.cbProfile, 1)
         said = Drive(Sub() Click(Forms.Form1.pbEditServerProfile), SaveAs("Renamed"))
         Equal("Edit Profile", said(0))
         Equal("Game A - Main|Game A - Renamed", Items(Forms.Form1.cbProfile))
@@ -46,7 +46,7 @@ Public Class ProfileTests
         Dim said = Drive(Sub() Click(Forms.Form1.pbDeleteServerProfile))
         Equal("You must select a profile first!", said(0))
 
-        Forms.Form1.cbProfile.SelectedIndex = 0
+        Pick(Forms.Form1.cbProfile, 0)
         said = Drive(Sub() Click(Forms.Form1.pbDeleteServerProfile), No)
         Equal("Game A - Main", Items(Forms.Form1.cbProfile))
         said = Drive(Sub() Click(Forms.Form1.pbDeleteServerProfile), Yes)
@@ -61,9 +61,7 @@ Public Class ProfileTests
         Start(GameLine("Game A", "/g/a") & GameLine("Game B", "/g/b"),
               ProfileLine("Game B", "Main", "me", "1.2.3.4", "4848", "Bot@irc.local:6667 as me", "secret", "+x"),
               IRCLine("me", "pw", "irc.local", "6667", "Bot"))
-        Forms.Form1.cbProfile.Focus()
-        Forms.Form1.cbProfile.SelectedIndex = 0
-        Application.DoEvents()
+        Pick(Forms.Form1.cbProfile, 0)
         Equal(0, Forms.Form1.cbProfile.SelectedIndex)
         Equal("me|secret|Game B|1.2.3.4|4848|+x|Bot@irc.local:6667 as me",
               String.Join("|", Forms.Form1.txtNick.Text, Forms.Form1.txtPass.Text, Forms.Form1.cbGames.Text, Forms.Form1.txtIP.Text,
