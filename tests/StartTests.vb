@@ -21,4 +21,19 @@ Public Class StartTests
         Check(Forms.Form1.btnLaunchSP.Enabled, "a selected game enables Launch Single Player")
     End Sub
 
+    ' Settings changed in the window are saved, and the next start reads them back from disk.
+    Public Sub SettingsSurviveRestart()
+        Start(GameLine("Game A", "/g/a"))
+        Forms.Form1.miClose1.PerformClick()
+        Forms.Form1.miLaunchSinglePlayerOption.PerformClick()
+        Forms.Form1.cbGames.SelectedIndex = 0
+        Forms.Form1.txtCommands.Text = "+saved"
+        Forms.Form1.miSave.PerformClick()
+        Restart()
+        Check(Forms.Form1.miClose1.Checked, "close after connecting is still on")
+        Check(Forms.Form1.miLaunchSinglePlayerOption.Checked AndAlso Not Forms.Form1.miLaunchSinglePlayerOption.Enabled, "the return-key choice is kept")
+        Equal("Game A|+saved", Forms.Form1.cbGames.Text & "|" & Forms.Form1.txtCommands.Text)
+        Equal("", Forms.Form1.txtNick.Text, "an empty saved nick stays empty")
+    End Sub
+
 End Class
