@@ -1014,7 +1014,9 @@ Public Class frmConfig
     ''' Settings are loaded in Form1_Activated, not here.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-
+        ' The slider's start position raises no ValueChanged, so its width and height are taken here;
+        ' otherwise Apply would write empty values when the slider was never moved.
+        TrackBar1_ValueChanged_1(sender, e)
     End Sub
 
     ''' <summary>
