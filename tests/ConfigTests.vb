@@ -10,12 +10,14 @@ Public Class ConfigTests
         Dim said = Drive(Sub() Forms.Form1.miConfigureGameOptions.PerformClick(),
                          Sub(f) f.DialogResult = DialogResult.OK,
                          Sub(f)
-                             Forms.frmConfig.RenderDeviceHeightWidth.Value = 1
                              Forms.frmConfig.RenderDeviceWindowed.Checked = True
+                             Forms.frmConfig.btnApply.PerformClick()
+                             Forms.frmConfig.RenderDeviceHeightWidth.Value = 1
                              Forms.frmConfig.btnOK.PerformClick()
                          End Sub)
         Check(said(0).StartsWith("This feature is far from complete."), said(0))
-        Equal("File Created and Settings Applied to Red Alert: A Path Beyond", said(2))
+        ' Apply before the resolution slider moved, then OK after it did.
+        Equal("File Created and Settings Applied to Red Alert: A Path Beyond / Settings Applied to Red Alert: A Path Beyond", String.Join(" / ", said.Skip(2)))
         Check(Not Forms.frmConfig.Visible, "OK closed the dialog")
         Dim engine As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "W3D Hub/games/apb-release/engine.cfg")
         Equal("Render :|{|  Width = 1024;|  Height = 768;|  FullscreenMode = 2;|  DisableVSync  = FALSE;|};", Lines(engine))

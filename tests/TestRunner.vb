@@ -18,7 +18,7 @@ Module TestRunner
         For Each group As Type In GetType(TestRunner).Assembly.GetTypes().Where(Function(t) t.Name.EndsWith("Tests")).OrderBy(Function(t) t.Name)
             For Each test In group.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly).OrderBy(Function(m) m.MetadataToken)
                 current = group.Name & "." & test.Name
-                watchdog.Change(180000, Threading.Timeout.Infinite)
+                watchdog.Change(90000, Threading.Timeout.Infinite)
                 Try
                     test.Invoke(Activator.CreateInstance(group), Nothing)
                     passed += 1
