@@ -116,6 +116,7 @@ Module mdlAuth
                 End If
             Next
             IRCprofiles = empty
+            frmNewProfile.cbIRCProfiles.Items.RemoveAt(Form1.cbIRCProfiles.SelectedIndex)
             Form1.cbIRCProfiles.Items.RemoveAt(Form1.cbIRCProfiles.SelectedIndex)
             Form1.cbIRCProfiles.SelectedIndex = 0
             My.Settings.lastIRC = 0

@@ -111,7 +111,9 @@ Module mdlGames
                 End If
             Next
             Games = empty
-            ' The combo index equals the array index, so the same position is removed from both.
+            ' The combo index equals the array index, so the same position is removed from the array and
+            ' from both game lists.
+            frmNewProfile.cbGames.Items.RemoveAt(Form1.cbGames.SelectedIndex)
             Form1.cbGames.Items.RemoveAt(Form1.cbGames.SelectedIndex)
             If Form1.cbGames.Items.Count > 0 Then
                 Form1.cbGames.SelectedIndex = 0
