@@ -74,6 +74,7 @@ Public Class GameTests
         said = Drive(Sub() Click(Forms.Form1.pbDeleteGame), Yes)
         Check(said(0).StartsWith("You are about to remove a game from the list."), "plain question: " & said(0))
         Equal("Game B", Items(Forms.Form1.cbGames))
+        Equal("Game B", Items(Forms.frmNewProfile.cbGames), "the profile dialog's list follows")
         Check(Not Lines(gamesFile).Contains("Game A"), "games.ein no longer holds the game")
     End Sub
 

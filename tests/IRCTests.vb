@@ -36,6 +36,7 @@ Public Class IRCTests
         said = Drive(Sub() Click(Forms.Form1.pbDeleteIRCProfile), Yes)
         Check(said(0).StartsWith("You are about to remove an IRC profile."), said(0))
         Equal("None", Items(Forms.Form1.cbIRCProfiles))
+        Equal("None", Items(Forms.frmNewProfile.cbIRCProfiles), "the profile dialog's list follows")
         Equal(0, Forms.Form1.cbIRCProfiles.SelectedIndex)
         Check(Not Lines(IRCFile).Contains("NICK="), "IRCprofiles.ein is empty")
     End Sub
