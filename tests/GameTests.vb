@@ -14,6 +14,7 @@ Public Class GameTests
     ' Jobs 2 and 3: a game added, then edited, reaches games.ein and both game lists.
     Public Sub AddThenEditGame()
         Start()
+        Equal("You must select a game first!", Drive(Sub() Click(Forms.Form1.pbEditGame))(0))
         Dim saveEnabled As New List(Of Boolean)
         Dim said = Drive(Sub() Click(Forms.Form1.pbAddGame), FillGame("Game A", "/g/a", saveEnabled))
         Equal("Add Game", said(0))

@@ -75,4 +75,14 @@ Public Class LaunchTests
         Equal("wwconfig ran", String.Join(" / ", LogOf(game, 1, "wwconfig.log")))
     End Sub
 
+    ' Job 19: the selected game's folder is opened by the shell; under Mono, which has none, the
+    ' program reports the failure in a box.
+    Public Sub OpenGameFolder()
+        Start(GameLine("Game A", "/g/a"))
+        Equal("No game selected!", Drive(Sub() Forms.Form1.miOpenGameFolder.PerformClick())(0))
+        Forms.Form1.cbGames.SelectedIndex = 0
+        Dim said = Drive(Sub() Forms.Form1.miOpenGameFolder.PerformClick())
+        Check(said.Count = 1 AndAlso said(0).Contains("Win32Exception"), "reported: " & String.Join(" / ", said))
+    End Sub
+
 End Class

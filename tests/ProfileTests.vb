@@ -1,8 +1,11 @@
 Public Class ProfileTests
 
-    Private Shared Function SaveAs(server As String) As Action(Of Form)
+    Private Shared Function SaveAs(server As String, Optional saveEnabled As List(Of Boolean) = Nothing) As Action(Of Form)
         Return Sub(f)
+                   Forms.frmNewProfile.txtServerName.Text = ""
+                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
                    Forms.frmNewProfile.txtServerName.Text = server
+                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
                    Forms.frmNewProfile.btnSave.PerformClick()
                    If f.Visible Then f.Close()
                End Sub
@@ -16,8 +19,10 @@ Public Class ProfileTests
         Forms.Form1.txtIP.Text = "1.2.3.4"
         Forms.Form1.txtPort.Text = "4848"
 
-        Dim said = Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile), SaveAs("Main"))
+        Dim saveEnabled As New List(Of Boolean)
+        Dim said = Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile), SaveAs("Main", saveEnabled))
         Equal("New Profile", String.Join(" / ", said))
+        Equal("False|True", String.Join("|", saveEnabled), "Save enabled only with a server name")
         Equal("Game A - Main", Items(Forms.Form1.cbProfile))
         Equal(0, Forms.Form1.cbProfile.SelectedIndex)
         Check(Lines(profilesFile).Contains("PROFILENAME=Game A - Main"), "profiles.ein holds the profile")
