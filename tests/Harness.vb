@@ -54,8 +54,8 @@ Module Harness
     End Sub
 
     ''' <summary>
-    ''' The restart of the program: settings saved as on exit, every window thrown away, the
-    ''' settings read back from disk and the main window opened again on the same data.
+    ''' The restart of the program: settings saved as on exit, the main window and the profile dialog
+    ''' thrown away, the settings read back from disk and the main window opened again on the same data.
     ''' </summary>
     Public Sub Restart()
         Settings.Save()

@@ -6,6 +6,11 @@ Module TestRunner
 
     <STAThread()>
     Function Main() As Integer
+        ' The tests delete and rewrite the data folder, so they run only in a throwaway HOME.
+        If Not filesPath.StartsWith(IO.Path.GetTempPath()) Then
+            Console.WriteLine("Run the tests with HOME in " & IO.Path.GetTempPath() & " (sh tests/run.sh does), never the user's.")
+            Return 2
+        End If
         Dim passed As Integer = 0
         Dim failed As Integer = 0
         ' A test left waiting on a window nobody answers would hang the run; the watchdog ends it.
