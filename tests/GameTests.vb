@@ -1,16 +1,5 @@
 Public Class GameTests
 
-    Private Shared Function FillGame(title As String, path As String, Optional saveEnabled As List(Of Boolean) = Nothing) As Action(Of Form)
-        Return Sub(f)
-                   Dim dialog As frmAddGame = CType(f, frmAddGame)
-                   dialog.txtTitle.Text = title
-                   saveEnabled?.Add(dialog.btnSave.Enabled)
-                   dialog.txtPath.Text = path
-                   saveEnabled?.Add(dialog.btnSave.Enabled)
-                   dialog.btnSave.PerformClick()
-               End Sub
-    End Function
-
     ' Jobs 2 and 3: a game added, then edited, reaches games.ein and both game lists.
     Public Sub AddThenEditGame()
         Start()

@@ -191,6 +191,36 @@ Module Harness
     End Sub
 
     ''' <summary>
+    ''' A step that fills the game dialog and saves; Save's state is recorded after each field.
+    ''' </summary>
+    Public Function FillGame(title As String, path As String, Optional saveEnabled As List(Of Boolean) = Nothing) As Action(Of Form)
+        Return Sub(f)
+                   Dim dialog As frmAddGame = CType(f, frmAddGame)
+                   dialog.txtTitle.Text = title
+                   saveEnabled?.Add(dialog.btnSave.Enabled)
+                   dialog.txtPath.Text = path
+                   saveEnabled?.Add(dialog.btnSave.Enabled)
+                   dialog.btnSave.PerformClick()
+                   If f.Visible Then f.Close()
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' A step that saves the profile dialog under a server name; Save's state is recorded before
+    ''' and after the name is typed.
+    ''' </summary>
+    Public Function SaveAs(server As String, Optional saveEnabled As List(Of Boolean) = Nothing) As Action(Of Form)
+        Return Sub(f)
+                   Forms.frmNewProfile.txtServerName.Text = ""
+                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
+                   Forms.frmNewProfile.txtServerName.Text = server
+                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
+                   Forms.frmNewProfile.btnSave.PerformClick()
+                   If f.Visible Then f.Close()
+               End Sub
+    End Function
+
+    ''' <summary>
     ''' A step that answers Mono's file dialog: the file name typed into its name box, then Open.
     ''' </summary>
     Public Function PickFile(file As String) As Action(Of Form)

@@ -1,16 +1,5 @@
 Public Class ProfileTests
 
-    Private Shared Function SaveAs(server As String, Optional saveEnabled As List(Of Boolean) = Nothing) As Action(Of Form)
-        Return Sub(f)
-                   Forms.frmNewProfile.txtServerName.Text = ""
-                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
-                   Forms.frmNewProfile.txtServerName.Text = server
-                   saveEnabled?.Add(Forms.frmNewProfile.btnSave.Enabled)
-                   Forms.frmNewProfile.btnSave.PerformClick()
-                   If f.Visible Then f.Close()
-               End Sub
-    End Function
-
     ' Job 5, on a first run with no profiles file: the fields become a profile; a duplicate name is refused.
     Public Sub SaveAsNewProfileRefusesDuplicate()
         Start(GameLine("Game A", "/g/a"))

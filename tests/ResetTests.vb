@@ -38,25 +38,14 @@ Public Class ResetTests
         Check(Not File.Exists(gamesFile) AndAlso Not File.Exists(profilesFile) AndAlso Not File.Exists(IRCFile), "files deleted")
         Equal("||None", Items(Forms.Form1.cbGames) & "|" & Items(Forms.Form1.cbProfile) & "|" & Items(Forms.Form1.cbIRCProfiles))
 
-        Drive(Sub() Click(Forms.Form1.pbAddGame),
-              Sub(f)
-                  Forms.frmAddGame.txtTitle.Text = "Game B"
-                  Forms.frmAddGame.txtPath.Text = "/g/b"
-                  Forms.frmAddGame.btnSave.PerformClick()
-                  If f.Visible Then f.Close()
-              End Sub)
+        Drive(Sub() Click(Forms.Form1.pbAddGame), FillGame("Game B", "/g/b"))
         Equal("Game B", Items(Forms.Form1.cbGames))
         Check(Not Lines(gamesFile).Contains("Game A"), "games.ein holds only the new game")
 
         Forms.Form1.txtNick.Text = "me"
         Forms.Form1.txtIP.Text = "1.2.3.4"
         Forms.Form1.txtPort.Text = "4848"
-        Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile),
-              Sub(f)
-                  Forms.frmNewProfile.txtServerName.Text = "New"
-                  Forms.frmNewProfile.btnSave.PerformClick()
-                  If f.Visible Then f.Close()
-              End Sub)
+        Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile), SaveAs("New"))
         Equal("Game B - New", Items(Forms.Form1.cbProfile))
         Check(Not Lines(profilesFile).Contains("Main"), "profiles.ein holds only the new profile")
     End Sub
