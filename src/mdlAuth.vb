@@ -21,8 +21,8 @@ Module mdlAuth
         End Function
     End Structure
     ''' <summary>
-    ''' A NICK line starts a new profile and later keys fill it in. Only the text between the first
-    ''' and second "=" is kept as the value.
+    ''' A NICK line starts a new profile and later keys fill it in. All the text after the first "="
+    ''' is kept as the value.
     ''' </summary>
     Public Sub loadIRCprofiles()
         If Directory.Exists(filesPath) Then
@@ -33,7 +33,7 @@ Module mdlAuth
                 Dim sr As StreamReader = New StreamReader(IRCFile)
                 Dim i As Integer = 0
                 Do Until sr.EndOfStream
-                    Dim arr() As String = sr.ReadLine.Split("="c)
+                    Dim arr() As String = sr.ReadLine.Split({"="c}, 2)
                     Select Case arr(0).ToUpper
                         Case "NICK"
                             ' With "None" plus two profiles, Length is 3. This makes the upper
@@ -78,7 +78,7 @@ Module mdlAuth
         End If
         Dim sw As StreamWriter = New StreamWriter(IRCFile)
         For x = 1 To IRCprofiles.Length - 1
-            ' On load this separator splits into empty parts, matches no key and is ignored.
+            ' On load this separator's first part is empty, matches no key and is ignored.
             sw.WriteLine("==========================================")
             sw.WriteLine("NICK=" & IRCprofiles(x).nick)
             sw.WriteLine("PASS=" & IRCprofiles(x).pass)

@@ -43,7 +43,7 @@ Module mdlGames
                 Dim sr As StreamReader = New StreamReader(gamesFile)
                 Dim i As Integer = -1
                 Do Until sr.EndOfStream
-                    Dim arr() As String = sr.ReadLine.Split("="c)
+                    Dim arr() As String = sr.ReadLine.Split({"="c}, 2)
                     Select Case arr(0).ToUpper
                         Case "GAMETITLE"
                             ReDim Preserve Games(Games.Length)

@@ -31,7 +31,7 @@ Module mdlProfiles
                 Dim sr As StreamReader = New StreamReader(profilesFile)
                 Dim i As Integer = -1
                 Do Until sr.EndOfStream
-                    Dim arr() As String = sr.ReadLine.Split("="c)
+                    Dim arr() As String = sr.ReadLine.Split({"="c}, 2)
                     Select Case arr(0).ToUpper
                         Case "PROFILENAME"
                             ReDim Preserve Profiles(Profiles.Length)
@@ -40,9 +40,8 @@ Module mdlProfiles
                         Case "NICK"
                             Profiles(i).nick = arr(1)
                         Case "PASS"
-                            ' "PASS=" gives two parts with an empty value. A value containing "="
-                            ' gives more parts and is stored as empty. The same holds for
-                            ' COMMANDS.
+                            ' "PASS=" gives two parts with an empty value, and a value containing "="
+                            ' stays whole in the second part. The same holds for COMMANDS.
                             If arr.Length = 2 AndAlso arr(1) IsNot Nothing Then
                                 Profiles(i).pass = arr(1)
                             Else

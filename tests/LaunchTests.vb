@@ -31,12 +31,13 @@ Public Class LaunchTests
         Equal("me|secret|1.2.3.4|4848|+x|0|1", String.Join("|", Settings.lastNick, Settings.lastPass, Settings.lastIP, Settings.lastPort.Trim(), Settings.lastCommands, Settings.lastGameTitle, Settings.lastIRC))
     End Sub
 
-    ' Job 11: single player runs the game with the commands alone and drops the profiles.
+    ' Job 11: single player runs the game, with the arguments of its path, and the commands alone,
+    ' and drops the profiles.
     Public Sub LaunchSinglePlayerRunsCommands()
         Dim game As String = GameStandIn()
-        FillConnection(game)
+        FillConnection(game & " -mod=x")
         Forms.Form1.btnLaunchSP.PerformClick()
-        Equal("+x", String.Join(" / ", LogOf(game)))
+        Equal("-mod=x +x", String.Join(" / ", LogOf(game)))
         Equal(0, Forms.Form1.cbIRCProfiles.SelectedIndex)
         Equal("+x", Settings.lastCommands)
     End Sub

@@ -53,11 +53,11 @@ Public Class ProfileTests
     ' Job 8: picking a profile fills the fields, its game and IRC profile; editing a field detaches it.
     Public Sub PickProfileFillsFieldsAndEditingDetaches()
         Start(GameLine("Game A", "/g/a") & GameLine("Game B", "/g/b"),
-              ProfileLine("Game B", "Main", "me", "1.2.3.4", "4848", "Bot@irc.local:6667 as me", "secret", "+x"),
+              ProfileLine("Game B", "Main", "me", "1.2.3.4", "4848", "Bot@irc.local:6667 as me", "se=cret", "+set a=1"),
               IRCLine("me", "pw", "irc.local", "6667", "Bot"))
         Pick(Forms.Form1.cbProfile, 0)
         Equal(0, Forms.Form1.cbProfile.SelectedIndex)
-        Equal("me|secret|Game B|1.2.3.4|4848|+x|Bot@irc.local:6667 as me",
+        Equal("me|se=cret|Game B|1.2.3.4|4848|+set a=1|Bot@irc.local:6667 as me",
               String.Join("|", Forms.Form1.txtNick.Text, Forms.Form1.txtPass.Text, Forms.Form1.cbGames.Text, Forms.Form1.txtIP.Text,
                           Forms.Form1.txtPort.Text.Trim(), Forms.Form1.txtCommands.Text, Forms.Form1.cbIRCProfiles.Text))
         Check(Forms.Form1.btnConnect.Enabled, "a complete profile enables Connect")
