@@ -55,7 +55,7 @@ Public Class frmConfig
     ''' </summary>
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Creates the key on first run so that OpenSubKey below returns a key instead of Nothing.
-        My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Asterisk")
+        My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Asterisk").Close()
         Dim AsterskRegistry As RegistryKey
         Dim LegacyRegistry As RegistryKey
         AsterskRegistry = Registry.CurrentUser
@@ -82,6 +82,7 @@ Public Class frmConfig
         Static_Projectors = LegacyRegistry.GetValue("Static_Projectors")
         Dynamic_Shadow_Resolution = LegacyRegistry.GetValue("Dynamic_shadow_Resolution")
         Static_Shadow_Resolution = LegacyRegistry.GetValue("Static_shadow_Resolution")
+        LegacyRegistry.Close()
 
         ' Either budget matching is enough, and 500000 is tested first. With a static budget of
         ' 100000 and a dynamic budget of 500000, the slider goes to 2. LOD_Budget_ValueChanged
@@ -272,12 +273,12 @@ Public Class frmConfig
         End If
 
         If Me.RenderDeviceForceVSync.Checked = True Then
-            ' vsync holds the text written into engine.cfg, and LegacyVSync holds the 0/1 written
-            ' to the registry.
-            vsync = "TRUE"
+            ' vsync holds the text written into engine.cfg's DisableVSync, so it is the opposite of
+            ' the box, and LegacyVSync holds the 0/1 written to the registry.
+            vsync = "FALSE"
             LegacyVSync = 1
         Else
-            vsync = "FALSE"
+            vsync = "TRUE"
             LegacyVSync = 0
         End If
 
@@ -304,7 +305,7 @@ Public Class frmConfig
         ' the same values that Form1_Activated reads as "Prelit_Mode" and "Shadow_Mode".
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_Projectors", Static_Projectors)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Dynamic_Shadow_Resolution", Dynamic_Shadow_Resolution)
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_Shadow_Resolutions", Static_Shadow_Resolution)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_Shadow_Resolution", Static_Shadow_Resolution)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Prelit_mode", Prelit_Mode)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Texture_Filter_Mode", Texture_Filter_Mode)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_LOD_Budget", Static_LOD_Budget)

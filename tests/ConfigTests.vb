@@ -11,6 +11,7 @@ Public Class ConfigTests
                          Sub(f) f.DialogResult = DialogResult.OK,
                          Sub(f)
                              Forms.frmConfig.RenderDeviceWindowed.Checked = True
+                             Forms.frmConfig.RenderDeviceForceVSync.Checked = True
                              Forms.frmConfig.btnApply.PerformClick()
                              Forms.frmConfig.RenderDeviceHeightWidth.Value = 1
                              Forms.frmConfig.btnOK.PerformClick()
