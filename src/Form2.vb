@@ -70,6 +70,7 @@ Public Class Form2
         ' The transform is reset first, so later drawing on this Graphics is not rotated.
         _TabBrush.Dispose()
         _TextBrush.Dispose()
+        _StringFlags.Dispose()
 
     End Sub
 

@@ -52,9 +52,9 @@ Public Class frmNewIRCProfile
     End Sub
 
     Private Sub saveIRC(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' An empty array lets Length be read below when no profiles were loaded.
+        ' Only the "None" slot when no profiles were loaded, so a new profile goes to slot 1.
         If IRCprofiles Is Nothing Then
-            Array.Resize(IRCprofiles, 0)
+            Array.Resize(IRCprofiles, 1)
         End If
 
         If editMode = True Then

@@ -179,5 +179,6 @@ Module mdlAuth
                 irc.Close()
             End If
         Loop
+        irc.Close()
     End Sub
 End Module
