@@ -28,7 +28,7 @@ Public Class frmConfig
     ''' <summary>
     ''' Field initializers run at construction, before the resolution slider has set ScreenWidth, so
     ''' Convert.ToInt32 receives a Nothing string and returns 0. LegacyWidth and LegacyHeight start
-    ''' as 0 and are replaced by the registry read in Form1_Activated.
+    ''' as 0 and are replaced by the registry read in frmConfig_Activated.
     ''' </summary>
     Public LegacyWidth As Object = Convert.ToInt32(ScreenWidth)
     Public LegacyHeight As Object = Convert.ToInt32(ScreenHeight)
@@ -53,13 +53,11 @@ Public Class frmConfig
     ''' fires its ValueChanged or SelectedIndexChanged handler, and that handler rewrites the
     ''' matching field. A control whose value does not change fires no handler.
     ''' </summary>
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmConfig_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Creates the key on first run so that OpenSubKey below returns a key instead of Nothing.
         My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Asterisk").Close()
-        Dim AsterskRegistry As RegistryKey
         Dim LegacyRegistry As RegistryKey
-        AsterskRegistry = Registry.CurrentUser
-        LegacyRegistry = AsterskRegistry.OpenSubKey("SOFTWARE\Asterisk")
+        LegacyRegistry = Registry.CurrentUser.OpenSubKey("SOFTWARE\Asterisk")
         ' A missing value comes back as Nothing, and converting Nothing to Integer gives 0. A
         ' setting that was never saved therefore reads as 0.
         Static_LOD_Budget = LegacyRegistry.GetValue("Static_LOD_Budget")
@@ -261,7 +259,7 @@ Public Class frmConfig
     ''' the tool's own key first, then to every game key that exists. It shows one message box per
     ''' game it writes to.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
+    Private Sub btnApply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApply.Click
         If Me.RenderDeviceWindowed.Checked = True Then
             ' engine.cfg uses FullscreenMode "2" for windowed and "1" for fullscreen. The registry
             ' form uses 1 for windowed and 0 for fullscreen, so both are set together.
@@ -302,7 +300,7 @@ Public Class frmConfig
         LegacyWidth = ScreenWidth
 
         ' Registry value names are not case-sensitive, so "Prelit_mode" and "Shadow_mode" here are
-        ' the same values that Form1_Activated reads as "Prelit_Mode" and "Shadow_Mode".
+        ' the same values that frmConfig_Activated reads as "Prelit_Mode" and "Shadow_Mode".
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_Projectors", Static_Projectors)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Dynamic_Shadow_Resolution", Dynamic_Shadow_Resolution)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Asterisk", "Static_Shadow_Resolution", Static_Shadow_Resolution)
@@ -783,16 +781,16 @@ Public Class frmConfig
     ''' OK applies the values as Apply does, then closes; Cancel closes without applying.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click, btnCancel.Click
-        If sender Is btnOK Then Button1_Click(sender, e)
+        If sender Is btnOK Then btnApply_Click(sender, e)
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' Maps the slider index to the width and height strings used by Apply, and shows them in
-    ''' Label1. The order must match the table in Form1_Activated. For example, index 9 gives "1360"
-    ''' and "768".
+    ''' Label1. The order must match the table in frmConfig_Activated. For example, index 9 gives
+    ''' "1360" and "768".
     ''' </summary>
-    Private Sub TrackBar1_ValueChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenderDeviceHeightWidth.ValueChanged
+    Private Sub RenderDeviceHeightWidth_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenderDeviceHeightWidth.ValueChanged
         If Me.RenderDeviceHeightWidth.Value = 0 Then
             Me.Label1.Text = "800 X 600"
             ScreenWidth = "800"
@@ -893,8 +891,8 @@ Public Class frmConfig
     End Sub
 
     ''' <summary>
-    ''' The single slider sets both budgets to the same value: 0, 100000 or 500000. Form1_Activated
-    ''' relies on these three values to place the slider again.
+    ''' The single slider sets both budgets to the same value: 0, 100000 or 500000.
+    ''' frmConfig_Activated relies on these three values to place the slider again.
     ''' </summary>
     Private Sub LOD_Budget_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LOD_Budget.ValueChanged
         If Me.LOD_Budget.Value = 0 Then
@@ -937,7 +935,7 @@ Public Class frmConfig
     End Sub
 
     ''' <summary>
-    ''' The inversion here mirrors Form1_Activated: slider 0 (Low) stores 2 and slider 2 (High)
+    ''' The inversion here mirrors frmConfig_Activated: slider 0 (Low) stores 2 and slider 2 (High)
     ''' stores 0.
     ''' </summary>
     Private Sub Texture_ResolutionTrack_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Texture_ResolutionTrack.ValueChanged
@@ -1012,12 +1010,12 @@ Public Class frmConfig
     End Sub
 
     ''' <summary>
-    ''' Settings are loaded in Form1_Activated, not here.
+    ''' Settings are loaded in frmConfig_Activated, not here.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The slider's start position raises no ValueChanged, so its width and height are taken here;
         ' otherwise Apply would write empty values when the slider was never moved.
-        TrackBar1_ValueChanged_1(sender, e)
+        RenderDeviceHeightWidth_ValueChanged(sender, e)
     End Sub
 
     ''' <summary>
