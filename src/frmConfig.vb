@@ -86,64 +86,64 @@ Public Class frmConfig
         ' 100000 and a dynamic budget of 500000, the slider goes to 2. LOD_Budget_ValueChanged
         ' then sets both fields to 500000. Any other value leaves the slider unchanged.
         If Static_LOD_Budget = 500000 Or Dynamic_LOD_Budget = 500000 Then
-            Me.LOD_Budget.Value = "2"
+            Me.LOD_Budget.Value = 2
         ElseIf Static_LOD_Budget = 100000 Or Dynamic_LOD_Budget = 100000 Then
-            Me.LOD_Budget.Value = "1"
+            Me.LOD_Budget.Value = 1
         ElseIf Static_LOD_Budget = 0 Or Dynamic_LOD_Budget = 0 Then
-            Me.LOD_Budget.Value = "0"
+            Me.LOD_Budget.Value = 0
         End If
         If Shadow_Mode = 0 Then
-            Me.Shadow_ModeTrack.Value = "0"
+            Me.Shadow_ModeTrack.Value = 0
         ElseIf Shadow_Mode = 1 Then
-            Me.Shadow_ModeTrack.Value = "1"
+            Me.Shadow_ModeTrack.Value = 1
         ElseIf Shadow_Mode = 2 Then
-            Me.Shadow_ModeTrack.Value = "2"
+            Me.Shadow_ModeTrack.Value = 2
         ElseIf Shadow_Mode = 3 Then
-            Me.Shadow_ModeTrack.Value = "3"
+            Me.Shadow_ModeTrack.Value = 3
         End If
         ' Texture_Resolution runs opposite to the slider. A stored 0 puts the slider at 2 (High)
         ' and a stored 2 puts it at 0 (Low). Texture_ResolutionTrack_ValueChanged applies the same
         ' inversion in reverse.
         If Texture_Resolution = 2 Then
-            Me.Texture_ResolutionTrack.Value = "0"
+            Me.Texture_ResolutionTrack.Value = 0
         ElseIf Texture_Resolution = 1 Then
-            Me.Texture_ResolutionTrack.Value = "1"
+            Me.Texture_ResolutionTrack.Value = 1
         ElseIf Texture_Resolution = 0 Then
-            Me.Texture_ResolutionTrack.Value = "2"
+            Me.Texture_ResolutionTrack.Value = 2
         End If
         If Particle_Detail = 0 Then
-            Me.Particle_DetailTrack.Value = "0"
+            Me.Particle_DetailTrack.Value = 0
         ElseIf Particle_Detail = 1 Then
-            Me.Particle_DetailTrack.Value = "1"
+            Me.Particle_DetailTrack.Value = 1
         ElseIf Particle_Detail = 2 Then
-            Me.Particle_DetailTrack.Value = "2"
+            Me.Particle_DetailTrack.Value = 2
         End If
         If Surface_Effect_Detail = 0 Then
-            Me.Surface_Effect_DetailTrack.Value = "0"
+            Me.Surface_Effect_DetailTrack.Value = 0
         ElseIf Surface_Effect_Detail = 1 Then
-            Me.Surface_Effect_DetailTrack.Value = "1"
+            Me.Surface_Effect_DetailTrack.Value = 1
         ElseIf Surface_Effect_Detail = 2 Then
-            Me.Surface_Effect_DetailTrack.Value = "2"
+            Me.Surface_Effect_DetailTrack.Value = 2
         End If
         If ShaderDetail = 0 Then
-            Me.ShaderDetailTrack.Value = "0"
+            Me.ShaderDetailTrack.Value = 0
         ElseIf ShaderDetail = 1 Then
-            Me.ShaderDetailTrack.Value = "1"
+            Me.ShaderDetailTrack.Value = 1
         ElseIf ShaderDetail = 2 Then
-            Me.ShaderDetailTrack.Value = "2"
+            Me.ShaderDetailTrack.Value = 2
         ElseIf ShaderDetail = 3 Then
-            Me.ShaderDetailTrack.Value = "3"
+            Me.ShaderDetailTrack.Value = 3
         ElseIf ShaderDetail = 4 Then
-            Me.ShaderDetailTrack.Value = "4"
+            Me.ShaderDetailTrack.Value = 4
         End If
         If SceneShaderDetail = 0 Then
-            Me.SceneShaderDetailTrack.Value = "0"
+            Me.SceneShaderDetailTrack.Value = 0
         ElseIf SceneShaderDetail = 1 Then
-            Me.SceneShaderDetailTrack.Value = "1"
+            Me.SceneShaderDetailTrack.Value = 1
         ElseIf SceneShaderDetail = 2 Then
-            Me.SceneShaderDetailTrack.Value = "2"
+            Me.SceneShaderDetailTrack.Value = 2
         ElseIf SceneShaderDetail = 3 Then
-            Me.SceneShaderDetailTrack.Value = "3"
+            Me.SceneShaderDetailTrack.Value = 3
         End If
         If Prelit_Mode = 0 Then
             Me.Prelit_ModeList.SelectedIndex = 0
@@ -187,68 +187,68 @@ Public Class frmConfig
         ' must match its last entry. The first match exits, and a pair not in the table leaves the
         ' slider unchanged.
         If LegacyWidth = 800 And LegacyHeight = 600 Then
-            Me.RenderDeviceHeightWidth.Value = "0"
+            Me.RenderDeviceHeightWidth.Value = 0
             Exit Sub
         End If
         If LegacyWidth = 1024 And LegacyHeight = 768 Then
-            Me.RenderDeviceHeightWidth.Value = "1"
+            Me.RenderDeviceHeightWidth.Value = 1
             Exit Sub
         End If
         If LegacyWidth = 1152 And LegacyHeight = 864 Then
-            Me.RenderDeviceHeightWidth.Value = "2"
+            Me.RenderDeviceHeightWidth.Value = 2
             Exit Sub
         End If
         ' 1280 x 600 is a preset here at index 3, between 1152 x 864 and 1280 x 720.
         If LegacyWidth = 1280 And LegacyHeight = 600 Then
-            Me.RenderDeviceHeightWidth.Value = "3"
+            Me.RenderDeviceHeightWidth.Value = 3
             Exit Sub
         End If
         If LegacyWidth = 1280 And LegacyHeight = 720 Then
-            Me.RenderDeviceHeightWidth.Value = "4"
+            Me.RenderDeviceHeightWidth.Value = 4
             Exit Sub
         End If
         If LegacyWidth = 1280 And LegacyHeight = 768 Then
-            Me.RenderDeviceHeightWidth.Value = "5"
+            Me.RenderDeviceHeightWidth.Value = 5
             Exit Sub
         End If
         If LegacyWidth = 1280 And LegacyHeight = 800 Then
-            Me.RenderDeviceHeightWidth.Value = "6"
+            Me.RenderDeviceHeightWidth.Value = 6
             Exit Sub
         End If
         If LegacyWidth = 1280 And LegacyHeight = 960 Then
-            Me.RenderDeviceHeightWidth.Value = "7"
+            Me.RenderDeviceHeightWidth.Value = 7
             Exit Sub
         End If
         If LegacyWidth = 1280 And LegacyHeight = 1024 Then
-            Me.RenderDeviceHeightWidth.Value = "8"
+            Me.RenderDeviceHeightWidth.Value = 8
             Exit Sub
         End If
         If LegacyWidth = 1360 And LegacyHeight = 768 Then
-            Me.RenderDeviceHeightWidth.Value = "9"
+            Me.RenderDeviceHeightWidth.Value = 9
             Exit Sub
         End If
         If LegacyWidth = 1366 And LegacyHeight = 768 Then
-            Me.RenderDeviceHeightWidth.Value = "10"
+            Me.RenderDeviceHeightWidth.Value = 10
             Exit Sub
         End If
         If LegacyWidth = 1400 And LegacyHeight = 1050 Then
-            Me.RenderDeviceHeightWidth.Value = "11"
+            Me.RenderDeviceHeightWidth.Value = 11
             Exit Sub
         End If
         If LegacyWidth = 1440 And LegacyHeight = 900 Then
-            Me.RenderDeviceHeightWidth.Value = "12"
+            Me.RenderDeviceHeightWidth.Value = 12
             Exit Sub
         End If
         If LegacyWidth = 1600 And LegacyHeight = 900 Then
-            Me.RenderDeviceHeightWidth.Value = "13"
+            Me.RenderDeviceHeightWidth.Value = 13
             Exit Sub
         End If
         If LegacyWidth = 1680 And LegacyHeight = 1050 Then
-            Me.RenderDeviceHeightWidth.Value = "14"
+            Me.RenderDeviceHeightWidth.Value = 14
             Exit Sub
         End If
         If LegacyWidth = 1920 And LegacyHeight = 1080 Then
-            Me.RenderDeviceHeightWidth.Value = "15"
+            Me.RenderDeviceHeightWidth.Value = 15
             Exit Sub
         End If
 
@@ -325,10 +325,9 @@ Public Class frmConfig
         ' but has no default value, it returns the supplied default "". So this tests whether the
         ' game's key is installed, not whether it holds a value.
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\apb-release", "", "") Is Nothing Then
-            ' RegistryExists is Boolean, so 0 becomes False and 1 becomes True.
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             ' Registry.SetValue creates the "System Settings" subkey if it is missing. Only the
@@ -393,9 +392,9 @@ Public Class frmConfig
 
         'Red Alert: A Path Beyond Testing
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\apb-testing", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\apb-testing\System Settings", "Static_Projectors", Static_Projectors)
@@ -444,9 +443,9 @@ Public Class frmConfig
 
         'Tiberian Sun Reborn Release
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\tsr-release", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\tsr-release\System Settings", "Static_Projectors", Static_Projectors)
@@ -494,9 +493,9 @@ Public Class frmConfig
 
         'Tiberian Sun Reborn Testing
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\tsr-testing", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\tsr-testing\System Settings", "Static_Projectors", Static_Projectors)
@@ -544,9 +543,9 @@ Public Class frmConfig
 
         'Apocalypse Rising Testing
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ar-testing", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ar-testing\System Settings", "Static_Projectors", Static_Projectors)
@@ -593,9 +592,9 @@ Public Class frmConfig
 
         'Battle For Dune: War Of Assasins Testing
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\woa-testing", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\woa-testing\System Settings", "Static_Projectors", Static_Projectors)
@@ -642,9 +641,9 @@ Public Class frmConfig
 
         'Battle For Dune: War Of Assasins Development
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\woa-dev", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\woa-dev\System Settings", "Static_Projectors", Static_Projectors)
@@ -692,9 +691,9 @@ Public Class frmConfig
 
         'Expansive Civilian Warfare Testing
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ecw-testing", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ecw-testing\System Settings", "Static_Projectors", Static_Projectors)
@@ -722,9 +721,9 @@ Public Class frmConfig
 
         'Expansive Civilian Warfare Development
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ecw-dev", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\W3D Hub\games\ecw-dev\System Settings", "Static_Projectors", Static_Projectors)
@@ -749,9 +748,9 @@ Public Class frmConfig
 
         'Renegade
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Westwood\Renegade", "", "") Is Nothing Then
-            RegistryExists = 0
+            RegistryExists = False
         Else
-            RegistryExists = 1
+            RegistryExists = True
         End If
         If RegistryExists Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Westwood\Renegade\System Settings", "Static_Projectors", Static_Projectors)
