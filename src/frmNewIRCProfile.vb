@@ -36,7 +36,7 @@ Public Class frmNewIRCProfile
         Me.Text = "New IRC Profile"
     End Sub
 
-    Private Sub frmAuth_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmNewIRCProfile_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         btnSave.Enabled = False
         Call enableSaveButton()
         txtNick.Select()
@@ -94,16 +94,16 @@ Public Class frmNewIRCProfile
     End Sub
 
     Private Sub txtIP_TextChanged(sender As Object, e As EventArgs) Handles txtIP.TextChanged
-        Dim allowedChars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz1234567890.-"
-        Dim ssCache As String = txtIP.Text
+        Dim allowedCharacters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz1234567890.-"
+        Dim inputText As String = txtIP.Text
         For i As Integer = 0 To (txtIP.Text.Length - 1)
-            Dim selection As String = txtIP.Text.Substring(i, 1)
-            If allowedChars.Contains(selection) = False Then
-                ssCache = ssCache.Replace(selection, String.Empty)
+            Dim testCharacter As String = txtIP.Text.Substring(i, 1)
+            If allowedCharacters.Contains(testCharacter) = False Then
+                inputText = inputText.Replace(testCharacter, String.Empty)
             End If
         Next
         ' Assigning Text raises TextChanged again; that pass finds nothing left to strip.
-        txtIP.Text = ssCache
+        txtIP.Text = inputText
         ' Puts the caret at the end after Text is reassigned.
         txtIP.Select(txtIP.Text.Length, 0)
     End Sub

@@ -135,19 +135,19 @@ Public Class frmNewProfile
 
 
     Private Sub txtIP_TextChanged(sender As Object, e As System.EventArgs) Handles txtIP.TextChanged
-        Dim TextCheck As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz1234567890.-"
-        Dim CheckString As String = txtIP.Text
+        Dim allowedCharacters As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz1234567890.-"
+        Dim inputText As String = txtIP.Text
 
-        ' Removes every copy of each character not in TextCheck. For example, "my host:27015"
-        ' becomes "myhost27015".
+        ' Removes every copy of each character not in allowedCharacters. For example,
+        ' "my host:27015" becomes "myhost27015".
         For i As Integer = 0 To txtIP.Text.Length - 1
-            Dim str As String = txtIP.Text.Substring(i, 1)
-            If Not TextCheck.Contains(str) Then
-                CheckString = CheckString.Replace(str, String.Empty)
+            Dim testCharacter As String = txtIP.Text.Substring(i, 1)
+            If Not allowedCharacters.Contains(testCharacter) Then
+                inputText = inputText.Replace(testCharacter, String.Empty)
             End If
         Next
 
-        txtIP.Text = CheckString
+        txtIP.Text = inputText
         ' Resetting Text moves the caret, so it is put back at the end.
         txtIP.Select(txtIP.Text.Length, 0)
 
