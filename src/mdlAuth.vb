@@ -106,16 +106,16 @@ Module mdlAuth
     ''' </summary>
     Public Sub deleteProfile()
         If IRCprofiles IsNot Nothing AndAlso IRCprofiles.Length > 0 Then
-            Dim empty() As IRCprofile = Nothing
-            Dim iend As Integer = 0
-            ReDim Preserve empty(IRCprofiles.Length - 2)
+            Dim remaining() As IRCprofile = Nothing
+            Dim remainingCount As Integer = 0
+            ReDim Preserve remaining(IRCprofiles.Length - 2)
             For x = 0 To IRCprofiles.Length - 1
                 If x <> Form1.cbIRCProfiles.SelectedIndex Then
-                    empty(iend) = IRCprofiles(x)
-                    iend += 1
+                    remaining(remainingCount) = IRCprofiles(x)
+                    remainingCount += 1
                 End If
             Next
-            IRCprofiles = empty
+            IRCprofiles = remaining
             frmNewProfile.cbIRCProfiles.Items.RemoveAt(Form1.cbIRCProfiles.SelectedIndex)
             Form1.cbIRCProfiles.Items.RemoveAt(Form1.cbIRCProfiles.SelectedIndex)
             Form1.cbIRCProfiles.SelectedIndex = 0
@@ -150,19 +150,18 @@ Module mdlAuth
     ''' connection ends, so the caller blocks until then.
     ''' </summary>
     Public Sub auth()
-        Dim IRCInt As Integer = Form1.cbIRCProfiles.SelectedIndex
+        Dim profileIndex As Integer = Form1.cbIRCProfiles.SelectedIndex
         Dim sMessage As String
         Dim irc As New Net.Sockets.TcpClient()
-        irc.Connect(IRCprofiles(IRCInt).server, CInt(IRCprofiles(IRCInt).port))
+        irc.Connect(IRCprofiles(profileIndex).server, CInt(IRCprofiles(profileIndex).port))
         Dim Reader As TextReader = New StreamReader(irc.GetStream())
         Dim Writer As TextWriter = New StreamWriter(irc.GetStream())
         ' The nick is also sent as the user name, which is what the ":nick!nick" test below
         ' depends on.
-        Writer.Write("USER " & IRCprofiles(IRCInt).nick & " 0 * :" & IRCprofiles(IRCInt).nick & vbNewLine _
-                    & "NICK " & IRCprofiles(IRCInt).nick & vbNewLine)
+        Writer.Write("USER " & IRCprofiles(profileIndex).nick & " 0 * :" & IRCprofiles(profileIndex).nick & vbNewLine _
+                    & "NICK " & IRCprofiles(profileIndex).nick & vbNewLine)
         Writer.Flush()
         Do
-            If Not irc.Connected Then Exit Do
             If Not irc.Connected Then Exit Do
             sMessage = Reader.ReadLine()
             If sMessage Is Nothing Then Exit Do
@@ -170,8 +169,8 @@ Module mdlAuth
                 Writer.WriteLine(sMessage.Replace("PING", "PONG"))
                 Writer.Flush()
             End If
-            If sMessage.StartsWith(":" & IRCprofiles(IRCInt).nick & "!" & IRCprofiles(IRCInt).nick) Then
-                Writer.WriteLine("PRIVMSG " & IRCprofiles(IRCInt).botName & " :!auth " & IRCprofiles(IRCInt).nick & " " & IRCprofiles(IRCInt).pass)
+            If sMessage.StartsWith(":" & IRCprofiles(profileIndex).nick & "!" & IRCprofiles(profileIndex).nick) Then
+                Writer.WriteLine("PRIVMSG " & IRCprofiles(profileIndex).botName & " :!auth " & IRCprofiles(profileIndex).nick & " " & IRCprofiles(profileIndex).pass)
                 Writer.WriteLine("QUIT :Quitting from Asterisk")
                 Writer.Flush()
                 wait(15000)

@@ -101,16 +101,16 @@ Module mdlGames
     End Sub
     Public Sub deleteGame()
         If Games IsNot Nothing AndAlso Games.Length > 0 Then
-            Dim empty() As Game = Nothing
-            Dim iend As Integer = 0
-            ReDim Preserve empty(Games.Length - 2)
+            Dim remaining() As Game = Nothing
+            Dim remainingCount As Integer = 0
+            ReDim Preserve remaining(Games.Length - 2)
             For x = 0 To Games.Length - 1
                 If x <> Form1.cbGames.SelectedIndex Then
-                    empty(iend) = Games(x)
-                    iend += 1
+                    remaining(remainingCount) = Games(x)
+                    remainingCount += 1
                 End If
             Next
-            Games = empty
+            Games = remaining
             ' The combo index equals the array index, so the same position is removed from the array and
             ' from both game lists.
             frmNewProfile.cbGames.Items.RemoveAt(Form1.cbGames.SelectedIndex)

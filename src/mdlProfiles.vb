@@ -106,17 +106,17 @@ Module mdlProfiles
     End Sub
     Public Sub deleteProfile()
         If Profiles IsNot Nothing AndAlso Profiles.Length > 0 Then
-            Dim empty() As Profile = Nothing
-            Dim iend As Integer = 0
+            Dim remaining() As Profile = Nothing
+            Dim remainingCount As Integer = 0
             ' Removing the only profile gives an upper bound of -1, an empty array.
-            ReDim Preserve empty(Profiles.Length - 2)
+            ReDim Preserve remaining(Profiles.Length - 2)
             For x = 0 To Profiles.Length - 1
                 If x <> Form1.cbProfile.SelectedIndex Then
-                    empty(iend) = Profiles(x)
-                    iend += 1
+                    remaining(remainingCount) = Profiles(x)
+                    remainingCount += 1
                 End If
             Next
-            Profiles = empty
+            Profiles = remaining
             Form1.cbProfile.Items.RemoveAt(Form1.cbProfile.SelectedIndex)
             ' With no profiles left there is nothing to select, so the saved choice and the fields
             ' are reset.
