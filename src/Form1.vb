@@ -177,13 +177,13 @@ Public Class Form1
 
         ' Preserve the current profile index before initializing the edit form. Switching games changes the profile menu's index value at times, and I want to preserve it.
 
-        Dim var As Integer = cbProfile.SelectedIndex
+        Dim profileIndex As Integer = cbProfile.SelectedIndex
 
         frmAddGame.edit()
         frmAddGame.ShowDialog(Me)
         ' Setting the index raises cbProfile_SelectedIndexChanged again, which reloads every field
         ' from that profile unless the index is -1.
-        cbProfile.SelectedIndex = var
+        cbProfile.SelectedIndex = profileIndex
 
     End Sub
 
@@ -650,8 +650,7 @@ Public Class Form1
     Private Sub detectReturnKeypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
         Handles txtNick.KeyPress, txtIP.KeyPress, txtPort.KeyPress, txtPass.KeyPress, txtCommands.KeyPress
 
-        ' 13 is the Enter key.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             If miLaunchSinglePlayerOption.Checked = True Then
                 btnLaunchSP.PerformClick()
             ElseIf miConnectToServerOption.Checked = True Then

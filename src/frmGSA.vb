@@ -10,10 +10,10 @@ Public Class frmGSA
         Form1.cbProfile.SelectedIndex = -1
         Form1.cbIRCProfiles.SelectedIndex = 0
 
-        ' Lines are expected as host:port; x(1) exists only when the selected line holds a colon.
-        Dim x() As [String] = lbGSA.SelectedItem.Split(":")
-        Form1.txtIP.Text = x(0)
-        Form1.txtPort.Text = x(1)
+        ' Lines are expected as host:port; parts(1) exists only when the line holds a colon.
+        Dim parts() As String = lbGSA.SelectedItem.Split(":")
+        Form1.txtIP.Text = parts(0)
+        Form1.txtPort.Text = parts(1)
 
         Me.Close()
     End Sub
