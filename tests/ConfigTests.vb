@@ -2,8 +2,9 @@ Imports Microsoft.Win32
 
 Public Class ConfigTests
 
-    ' Job 17 in test mode, and job 18: OK writes the resolution to engine.cfg of an installed game
-    ' key and the values to HKCU\SOFTWARE\Asterisk, which the next activation reads back; Cancel closes.
+    ' In test mode WWConfig opens the settings dialog. OK writes the resolution to engine.cfg of an
+    ' installed game key and the values to HKCU\SOFTWARE\Asterisk, which the next activation reads
+    ' back; Cancel closes.
     Public Sub SettingsDialogAppliesAndReadsBack()
         Registry.CurrentUser.CreateSubKey("SOFTWARE\W3D Hub\games\apb-release").Close()
         Start(Nothing, Nothing, Nothing, Sub() Settings.testMode = True)

@@ -1,6 +1,6 @@
 Public Class GSATests
 
-    ' Job 13: the master stand-in's two servers are listed in order; a double-click fills the fields.
+    ' The master stand-in's two servers are listed in order; a double-click fills the fields.
     Public Sub ListServersAndPickOne()
         Dim list As String = Path.Combine(Path.GetTempPath(), "gsa-" & Guid.NewGuid().ToString("N") & ".txt")
         File.WriteAllLines(list, {"10.0.0.1:4848", "192.168.5.9:27015"})

@@ -1,6 +1,6 @@
 Public Class GameTests
 
-    ' Jobs 2 and 3: a game added, then edited, reaches games.ein and both game lists.
+    ' A game added, then edited, reaches games.ein and both game lists.
     Public Sub AddThenEditGame()
         Start()
         Equal("You must select a game first!", Drive(Sub() Click(Forms.Form1.pbEditGame))(0))
@@ -20,7 +20,7 @@ Public Class GameTests
         Check(Lines(gamesFile).Contains("GAMETITLE=Game A2|PATH=/g/a2"), "games.ein holds the edit")
     End Sub
 
-    ' Job 2: Locate puts the chosen file into the path field.
+    ' Locate puts the chosen file into the path field.
     Public Sub LocatePutsChosenFileIntoPath()
         Start()
         Dim chosen As String = Nothing
@@ -34,7 +34,7 @@ Public Class GameTests
         Equal("/usr/bin/env", chosen)
     End Sub
 
-    ' Job 2 from the profile dialog: the new game shows in that dialog's list.
+    ' A game added from the profile dialog shows in that dialog's list.
     Public Sub AddGameFromProfileDialog()
         Start(GameLine("Game A", "/g/a"))
         Dim listed As String = Nothing
@@ -49,7 +49,7 @@ Public Class GameTests
         Equal("Game A|Game B", Items(Forms.Form1.cbGames))
     End Sub
 
-    ' Job 4: delete asks first, and warns when a server profile uses the game.
+    ' Delete asks first, and warns when a server profile uses the game.
     Public Sub DeleteGameWarnsWhenInUse()
         Start(GameLine("Game A", "/g/a") & GameLine("Game B", "/g/b"), ProfileLine("Game B", "Main", "me", "1.2.3.4", "4848"))
         Dim said = Drive(Sub() Click(Forms.Form1.pbDeleteGame))

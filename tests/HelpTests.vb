@@ -1,6 +1,6 @@
 Public Class HelpTests
 
-    ' Job 23: About and Report a Bug open and close.
+    ' About and Report a Bug open and close.
     Public Sub AboutAndReportOpenAndClose()
         Start()
         Dim shown As String = Nothing
@@ -23,7 +23,7 @@ Public Class HelpTests
         Check(Not Forms.frmReport.Visible, "Report closed")
     End Sub
 
-    ' Job 24: Exit closes the launcher.
+    ' Exit closes the launcher.
     Public Sub ExitCloses()
         Start()
         Dim main As Form1 = Forms.Form1

@@ -16,7 +16,7 @@ Public Class IRCTests
                End Sub
     End Function
 
-    ' Job 9: add, edit, then delete an IRC profile; Save waits for the password.
+    ' Add, edit, then delete an IRC profile; Save waits for the password.
     Public Sub AddEditDeleteIRCProfile()
         Start(GameLine("Game A", "/g/a"))
         Dim saveEnabled As New List(Of Boolean)
@@ -52,7 +52,7 @@ Public Class IRCTests
         Equal("None|Bot@irc.local:6667 as me", Items(Forms.Form1.cbIRCProfiles))
     End Sub
 
-    ' Job 12: !auth registers as the profile's nick, waits for its own prefix, and messages the bot.
+    ' !auth registers as the profile's nick, waits for its own prefix, and messages the bot.
     Public Sub ExecuteAuthMessagesTheBot()
         Dim server As New IrcListener()
         Start(GameLine("Game A", "/g/a"), Nothing, IRCLine("me", "pw", "127.0.0.1", CStr(server.Port), "Bot"))

@@ -10,7 +10,7 @@ Public Class LaunchTests
         Forms.Form1.txtCommands.Text = "+x"
     End Sub
 
-    ' Job 10: the game gets the full command line, the pre- and post-launch apps run, the IRC
+    ' The game gets the full command line, the pre- and post-launch apps run, the IRC
     ' profile's !auth follows, and the last data is saved.
     Public Sub ConnectRunsGameAuthsAndSaves()
         Dim game As String = GameStandIn()
@@ -31,7 +31,7 @@ Public Class LaunchTests
         Equal("me|secret|1.2.3.4|4848|+x|0|1", String.Join("|", Settings.lastNick, Settings.lastPass, Settings.lastIP, Settings.lastPort.Trim(), Settings.lastCommands, Settings.lastGameTitle, Settings.lastIRC))
     End Sub
 
-    ' Job 11: single player runs the game, with the arguments of its path, and the commands alone,
+    ' Single player runs the game, with the arguments of its path, and the commands alone,
     ' and drops the profiles.
     Public Sub LaunchSinglePlayerRunsCommands()
         Dim game As String = GameStandIn()
@@ -66,7 +66,7 @@ Public Class LaunchTests
         Equal(0, LogOf(game).Length, "the game did not run")
     End Sub
 
-    ' Job 17: WWConfig runs wwconfig.exe beside the selected game.
+    ' WWConfig runs wwconfig.exe beside the selected game.
     Public Sub WWConfigRunsBesideGame()
         Dim game As String = GameStandIn()
         Start(GameLine("Game A", game))
@@ -76,7 +76,7 @@ Public Class LaunchTests
         Equal("wwconfig ran", String.Join(" / ", LogOf(game, 1, "wwconfig.log")))
     End Sub
 
-    ' Job 19: the selected game's folder is opened by the shell; under Mono, which has none, the
+    ' The selected game's folder is opened by the shell; under Mono, which has none, the
     ' program reports the failure in a box.
     Public Sub OpenGameFolder()
         Start(GameLine("Game A", "/g/a"))

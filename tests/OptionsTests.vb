@@ -1,6 +1,6 @@
 Public Class OptionsTests
 
-    ' Job 14: enabling needs a chosen application; choosing shows it; clicking it clears and disables.
+    ' Enabling needs a chosen application; choosing shows it; clicking it clears and disables.
     Public Sub PreAndPostLaunchSelectEnableClear()
         Start(GameLine("Game A", "/g/a"))
         Equal("Please choose an application first.", Drive(Sub() Forms.Form1.miEnablePreLaunchApp.PerformClick())(0))
@@ -21,7 +21,7 @@ Public Class OptionsTests
         Check(Settings.postLaunchApp = "" AndAlso Not Settings.enablePostLaunchApp, "post-launch cleared and disabled")
     End Sub
 
-    ' Job 15: Enter in a field runs the chosen option; the choice is one of three and is saved.
+    ' Enter in a field runs the chosen option; the choice is one of three and is saved.
     Public Sub ReturnKeyRunsChosenOption()
         Dim game As String = GameStandIn()
         Start(GameLine("Game A", game))
@@ -40,7 +40,7 @@ Public Class OptionsTests
         Equal(1, LogOf(game).Length, "Do Nothing launches nothing")
     End Sub
 
-    ' Job 16: close after connecting and after single player; save last data; save current data.
+    ' Close after connecting and after single player; save last data; save current data.
     Public Sub CloseAfterLaunchAndSaveData()
         Dim game As String = GameStandIn()
         Start(GameLine("Game A", game) & GameLine("Game B", game))

@@ -1,6 +1,6 @@
 Public Class ProfileTests
 
-    ' Job 5, on a first run with no profiles file: the fields become a profile; a duplicate name is refused.
+    ' On a first run with no profiles file, the fields become a profile; a duplicate name is refused.
     Public Sub SaveAsNewProfileRefusesDuplicate()
         Start(GameLine("Game A", "/g/a"))
         Forms.Form1.txtNick.Text = "me"
@@ -21,7 +21,7 @@ Public Class ProfileTests
         Equal("Game A - Main", Items(Forms.Form1.cbProfile))
     End Sub
 
-    ' Job 6: the edited profile replaces the selected one.
+    ' The edited profile replaces the selected one.
     Public Sub EditProfile()
         Start(GameLine("Game A", "/g/a"), ProfileLine("Game A", "Main", "me", "1.2.3.4", "4848") & ProfileLine("Game A", "Other", "you", "5.6.7.8", "4849"))
         Dim said = Drive(Sub() Click(Forms.Form1.pbEditServerProfile))
@@ -34,7 +34,7 @@ Public Class ProfileTests
         Check(Lines(profilesFile).Contains("IP=5.6.7.8|PORT=4849|COMMANDS=|IRCPROFILE=None|SERVERNAME=Renamed"), "profiles.ein holds the edit")
     End Sub
 
-    ' Job 7: delete asks first; the last one gone clears the fields.
+    ' Delete asks first; the last one gone clears the fields.
     Public Sub DeleteProfile()
         Start(GameLine("Game A", "/g/a"), ProfileLine("Game A", "Main", "me", "1.2.3.4", "4848"))
         Dim said = Drive(Sub() Click(Forms.Form1.pbDeleteServerProfile))
@@ -50,7 +50,7 @@ Public Class ProfileTests
         Check(Not Lines(profilesFile).Contains("Main"), "profiles.ein no longer holds it")
     End Sub
 
-    ' Job 8: picking a profile fills the fields, its game and IRC profile; editing a field detaches it.
+    ' Picking a profile fills the fields, its game and IRC profile; editing a field detaches it.
     Public Sub PickProfileFillsFieldsAndEditingDetaches()
         Start(GameLine("Game A", "/g/a") & GameLine("Game B", "/g/b"),
               ProfileLine("Game B", "Main", "me", "1.2.3.4", "4848", "Bot@irc.local:6667 as me", "se=cret", "+set a=1"),

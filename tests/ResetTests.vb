@@ -11,7 +11,7 @@ Public Class ResetTests
               End Sub)
     End Sub
 
-    ' Job 20: Clear Saved Default Profile.
+    ' Clear Saved Default Profile.
     Public Sub ClearSavedDefaultProfile()
         StartWithEverything()
         Equal(0, Forms.Form1.cbProfile.SelectedIndex)
@@ -20,7 +20,7 @@ Public Class ResetTests
         Equal(-1, Forms.Form1.cbProfile.SelectedIndex)
     End Sub
 
-    ' Job 20: Reset Fields, outside test mode, clears the saved settings and the fields.
+    ' Reset Fields, outside test mode, clears the saved settings and the fields.
     Public Sub ResetFieldsOutsideTestMode()
         StartWithEverything()
         Forms.Form1.miClearDefaultFields.PerformClick()
@@ -29,7 +29,7 @@ Public Class ResetTests
         Check(Not Forms.Form1.btnLaunchSP.Enabled, "buttons disabled")
     End Sub
 
-    ' Job 20: the purges delete the files and the lists, and what is saved next does not bring the purged back.
+    ' The purges delete the files and the lists, and what is saved next does not bring the purged back.
     Public Sub PurgesForgetThePurged()
         StartWithEverything()
         Forms.Form1.miPurgeGamesList.PerformClick()
@@ -50,7 +50,7 @@ Public Class ResetTests
         Check(Not Lines(profilesFile).Contains("Main"), "profiles.ein holds only the new profile")
     End Sub
 
-    ' Job 20: Complete Reset runs every step, outside test mode too.
+    ' Complete Reset runs every step, outside test mode too.
     Public Sub CompleteReset()
         StartWithEverything()
         Forms.Form1.miCompleteReset.PerformClick()

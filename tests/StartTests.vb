@@ -1,6 +1,6 @@
 Public Class StartTests
 
-    ' Job 1: the lists come from the three data files and the saved fields are put back.
+    ' The lists come from the three data files and the saved fields are put back.
     Public Sub StartReadsDataFilesAndSavedSettings()
         Start(GameLine("Game A", "/g/a") & GameLine("Game B", "/g/b"),
               ProfileLine("Game B", "Main", "me", "10.1.1.1", "4848"),

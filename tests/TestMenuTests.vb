@@ -1,6 +1,6 @@
 Public Class TestMenuTests
 
-    ' Job 21: test mode shows the New, Edit and Theme menus; turned on twice, the themes are listed once.
+    ' Test mode shows the New, Edit and Theme menus; turned on twice, the themes are listed once.
     Public Sub TestModeShowsMenusAndThemesOnce()
         Start()
         Forms.Form1.miTestMode.PerformClick()
@@ -13,7 +13,7 @@ Public Class TestMenuTests
         Equal(ColorTranslator.FromHtml("#F0F0F0"), Forms.Form1.BackColor)
     End Sub
 
-    ' Job 22: a picked theme recolours the windows and is put back on the next start.
+    ' A picked theme recolours the windows and is put back on the next start.
     Public Sub ThemeIsRemembered()
         Start(Nothing, Nothing, Nothing, Sub() Settings.testMode = True)
         Forms.Form1.cbTheme.SelectedIndex = 1
@@ -25,7 +25,7 @@ Public Class TestMenuTests
         Equal(ColorTranslator.FromHtml("#F0F0F0"), Forms.Form1.BackColor)
     End Sub
 
-    ' Job 21: debug mode is in LaunchTests; hiding the menu, and the test button.
+    ' Debug mode is in LaunchTests; hiding the menu, and the test button.
     Public Sub HideMenuAndTestButton()
         Start()
         Equal("Just an extra button for testing purposes.", Drive(Sub() Forms.Form1.miTestButton.PerformClick())(0))
