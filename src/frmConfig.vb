@@ -26,12 +26,11 @@ Public Class frmConfig
     Public Prelit_Mode As Integer
     Public Texture_Filter_Mode As Integer
     ''' <summary>
-    ''' Field initializers run at construction, before the resolution slider has set ScreenWidth, so
-    ''' Convert.ToInt32 receives a Nothing string and returns 0. LegacyWidth and LegacyHeight start
-    ''' as 0 and are replaced by the registry read in frmConfig_Activated.
+    ''' LegacyWidth and LegacyHeight start as 0 and are replaced by the registry read in
+    ''' frmConfig_Activated.
     ''' </summary>
-    Public LegacyWidth As Object = Convert.ToInt32(ScreenWidth)
-    Public LegacyHeight As Object = Convert.ToInt32(ScreenHeight)
+    Public LegacyWidth As Object = 0
+    Public LegacyHeight As Object = 0
     ''' <summary>
     ''' vsync and FullscreenMode are the text forms for engine.cfg. LegacyVSync and
     ''' LegacyFullscreenMode are the 0/1 registry forms of the same choices.
