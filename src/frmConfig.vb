@@ -364,8 +364,8 @@ Public Class frmConfig
                 ' entry once.
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 ' Close flushes the buffered lines to disk. The file is incomplete until this
                 ' call.
@@ -381,8 +381,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to Red Alert: A Path Beyond")
@@ -419,8 +419,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Red Alert: A Path Beyond TEST BUILD")
@@ -432,8 +432,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to Red Alert: A Path Beyond TEST BUILD")
@@ -469,8 +469,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Tiberian Sun: Reborn")
@@ -482,8 +482,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to to Tiberian Sun: Reborn")
@@ -519,8 +519,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Tiberian Sun: Reborn TESTBUILD")
@@ -532,8 +532,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to Tiberian Sun: Reborn TESTBUILD")
@@ -568,8 +568,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Apocalypse Rising TESTBUILD")
@@ -581,8 +581,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to to Apocalypse Rising TESTBUILD")
@@ -617,8 +617,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Battle For Dune: War Of Assasins TESTBUILD")
@@ -630,8 +630,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to Battle For Dune: War Of Assasins TESTBUILD")
@@ -667,8 +667,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("Settings Applied to Battle For Dune: War Of Assasins DEVBUILD")
@@ -680,8 +680,8 @@ Public Class frmConfig
                 Dim i As Integer = 0
                 Do
                     writer.WriteLine(data(i))
-                    i = (i + 1)
-                Loop While (i <= 6)
+                    i += 1
+                Loop While i <= 6
 
                 writer.Close()
                 MessageBox.Show("File Created and Settings Applied to Battle For Dune: War Of Assasins DEVBUILD")
