@@ -18,8 +18,9 @@ Module mdlProfiles
     Public Sub createProfilesFile()
         ' -1 means no profile is selected.
         My.Settings.lastProfile = -1
-        ' An empty list, so Profiles.Length can be read before the first profile is saved.
-        ReDim Profiles(-1)
+        ' On a first run the list starts empty, so Profiles.Length can be read before the first
+        ' save. A list that already holds a new profile, as after a purge, is kept for saveProfiles.
+        If Profiles Is Nothing Then ReDim Profiles(-1)
         File.Create(profilesFile).Close()
     End Sub
     Public Sub loadProfiles()

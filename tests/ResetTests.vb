@@ -47,7 +47,7 @@ Public Class ResetTests
         Forms.Form1.txtPort.Text = "4848"
         Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile), SaveAs("New"))
         Equal("Game B - New", Items(Forms.Form1.cbProfile))
-        Check(Not Lines(profilesFile).Contains("Main"), "profiles.ein holds only the new profile")
+        Check(Not Lines(profilesFile).Contains("Main") AndAlso Lines(profilesFile).Contains("PROFILENAME=Game B - New"), "profiles.ein holds only the new profile")
     End Sub
 
     ' Complete Reset runs every step, outside test mode too.
