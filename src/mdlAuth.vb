@@ -74,7 +74,8 @@ Module mdlAuth
             If Not Directory.Exists(filesPath) Then
                 createFileDir()
             End If
-            createIRCProfilesFile()
+            ' The StreamWriter below creates the file. "None" is already in place from loading or
+            ' the purge, so createIRCProfilesFile would add it again and drop the new profile.
         End If
         Dim sw As StreamWriter = New StreamWriter(IRCFile)
         For x = 1 To IRCprofiles.Length - 1

@@ -1,7 +1,7 @@
 Public Class IRCTests
 
     ' Fills the five fields with the password typed last, and records whether Save was enabled then.
-    Private Shared Function FillIRC(nick As String, pass As String, server As String, port As String, bot As String, saveEnabled As List(Of Boolean)) As Action(Of Form)
+    Friend Shared Function FillIRC(nick As String, pass As String, server As String, port As String, bot As String, saveEnabled As List(Of Boolean)) As Action(Of Form)
         Return Sub(f)
                    Dim dialog As frmNewIRCProfile = CType(f, frmNewIRCProfile)
                    dialog.txtNick.Text = nick

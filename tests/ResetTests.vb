@@ -48,6 +48,10 @@ Public Class ResetTests
         Drive(Sub() Click(Forms.Form1.pbSaveAsNewServerProfile), SaveAs("New"))
         Equal("Game B - New", Items(Forms.Form1.cbProfile))
         Check(Not Lines(profilesFile).Contains("Main") AndAlso Lines(profilesFile).Contains("PROFILENAME=Game B - New"), "profiles.ein holds only the new profile")
+
+        Drive(Sub() Click(Forms.Form1.pbAddIRCProfile), IRCTests.FillIRC("carol", "cpw", "127.0.0.1", "6667", "AuthBot", New List(Of Boolean)))
+        Equal("None|AuthBot@127.0.0.1:6667 as carol", Items(Forms.Form1.cbIRCProfiles))
+        Check(Lines(IRCFile).Contains("NICK=carol") AndAlso Not Lines(IRCFile).Contains("NICK=me"), "IRCprofiles.ein holds only the new IRC profile")
     End Sub
 
     ' Complete Reset runs every step, outside test mode too.
