@@ -29,7 +29,7 @@ Public Class ResetTests
         Check(Not Forms.Form1.btnLaunchSP.Enabled, "buttons disabled")
     End Sub
 
-    ' The purges delete the files and the lists, and what is saved next does not bring the purged back.
+    ' The purges delete the files and the lists; what is saved next is written, and the purged stay gone.
     Public Sub PurgesForgetThePurged()
         StartWithEverything()
         Forms.Form1.miPurgeGamesList.PerformClick()
